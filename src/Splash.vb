@@ -13,6 +13,7 @@ Public Class Splash
         ' directory.  If the file does not exist create this file and 
         ' enter the value of "moveon" in the file.
         If System.IO.File.Exists("moveon.txt") Then
+            Me.Visible = False
             EULA.Show()
         Else
             ' The relative path resolves against the current working directory.

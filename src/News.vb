@@ -1,0 +1,3 @@
+Public Class News
+    Inherits System.Windows.Forms.Form
+End Class

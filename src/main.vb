@@ -1,0 +1,3 @@
+Public Class main
+    Inherits System.Windows.Forms.Form
+End Class
