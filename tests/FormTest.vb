@@ -21,6 +21,24 @@ Public MustInherit Class FormTest
         Return condition()
     End Function
 
+    ' Answers every request on the services' port with the body, as the news and quote services do, until disposed.
+    Protected Shared Function Serve(ByVal body As String) As HttpListener
+        Dim listener As New HttpListener()
+        listener.Prefixes.Add(New Uri(ConfigurationManager.AppSettings("NewsService")).GetLeftPart(UriPartial.Authority) & "/")
+        listener.Start()
+        Dim answer As New Threading.Thread(Sub()
+                                               Try
+                                                   Do
+                                                       listener.GetContext().Response.Close(Text.Encoding.UTF8.GetBytes(body), False)
+                                                   Loop
+                                               Catch ex As Exception ' the listener is closed
+                                               End Try
+                                           End Sub)
+        answer.IsBackground = True
+        answer.Start()
+        Return listener
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         My.Forms.First = Nothing
         My.Forms.Splash = Nothing
