@@ -27,7 +27,7 @@ Public Class main
         End Try
         Dim lines = quotes.Split(New Char() {ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
         For Each row As DataGridViewRow In dgvStocks.Rows
-            row.Cells(1).Value = lines(row.Index).Split(","c)(1)
+            row.Cells(colPrice.Index).Value = lines(row.Index).Split(","c)(1)
             CheckAlerts(row)
         Next
         lblStatus.Text = "Prices as of " & Now
@@ -35,16 +35,16 @@ Public Class main
 
     ' A high alert at or above the Alert High level, a low alert at or below the Alert Low level; an empty level sets none.
     Private Sub CheckAlerts(ByVal row As DataGridViewRow)
-        Dim price = row.Cells(1).Value
-        row.Cells(2).Value = ""
+        Dim price = row.Cells(colPrice.Index).Value
+        row.Cells(colAlert.Index).Value = ""
         If Not IsNumeric(price) Then Exit Sub
-        If IsNumeric(row.Cells(3).Value) AndAlso CDbl(price) >= CDbl(row.Cells(3).Value) Then row.Cells(2).Value = "HIGH"
-        If IsNumeric(row.Cells(4).Value) AndAlso CDbl(price) <= CDbl(row.Cells(4).Value) Then row.Cells(2).Value = "LOW"
+        If IsNumeric(row.Cells(colHigh.Index).Value) AndAlso CDbl(price) >= CDbl(row.Cells(colHigh.Index).Value) Then row.Cells(colAlert.Index).Value = "HIGH"
+        If IsNumeric(row.Cells(colLow.Index).Value) AndAlso CDbl(price) <= CDbl(row.Cells(colLow.Index).Value) Then row.Cells(colAlert.Index).Value = "LOW"
     End Sub
 
     Private Sub dgvStocks_CellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs) Handles dgvStocks.CellValidating
         ' An alert level that is not a number is refused and not kept.
-        If e.ColumnIndex > 2 AndAlso e.FormattedValue <> "" AndAlso Not IsNumeric(e.FormattedValue) Then
+        If e.ColumnIndex >= colHigh.Index AndAlso e.FormattedValue <> "" AndAlso Not IsNumeric(e.FormattedValue) Then
             lblStatus.Text = """" & e.FormattedValue & """ is not a number: type a price, or leave the level empty."
             e.Cancel = True
         End If
